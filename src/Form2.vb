@@ -11,18 +11,19 @@ Public Class Form2
     Private ServerTemplateDates As New SortedList 'A list of the names of the templates and the last date they were updated, as per the web server
     Friend ClientTemplateDates As New SortedList  'A list of the templates on this computer and the last date the local file was updated
     Private TemplatesPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\Templates" 'The path to the template xml files.
+    Private TemplatesUrl As String = If(Environment.GetEnvironmentVariable("TEMPLATES_URL"), "http://templates.example/ItemTemplates/") 'The web server folder of the templates, set by TEMPLATES_URL.
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'displays an ordered list of product templates that can be selected and loaded to the screen
         ItemTemplates = New SortedList(Of String, Template)
         'download the templates list from the website
         Dim aWebClient As New WebClient
-        Dim aWebListing = aWebClient.DownloadString("http://templates.example/ItemTemplates/TemplatesList.txt") 'A listing of file names and dates on the web server.
+        Dim aWebListing = aWebClient.DownloadString(TemplatesUrl & "TemplatesList.txt") 'A listing of file names and dates on the web server.
         'download the locally stored template listing
         Dim aTemplatesList As StreamReader = New StreamReader(TemplatesPath & "\TemplatesList.txt")   'A listing of the locally stored files and their last updated date. 
         'parse the file listings into names and dates and store them.
         Dim aTemplateFromNet As String()
         Dim aTemplateFromComputer As String()
-        Dim aWebFileList As String() = aWebListing.Split(ControlChars.NewLine)  'splits the string downloaded from the internet into file information.
+        Dim aWebFileList As String() = aWebListing.Split({ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)  'splits the string downloaded from the internet into file information.
         Try
             For Each aFile As String In aWebFileList
                 aTemplateFromNet = aFile.Split(",")
@@ -107,7 +108,7 @@ Public Class Form2
         End If
         'gets it from the site and puts it on the computer
         Dim aWebClient As New WebClient
-        aWebClient.DownloadFile("Http://templates.example/ItemTemplates/" & filename & ".xtp", aLocalPath)
+        aWebClient.DownloadFile(TemplatesUrl & filename & ".xtp", aLocalPath)
     End Sub
 
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
