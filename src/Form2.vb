@@ -41,7 +41,11 @@ Public Class Form2
 
         'Compare the dates of the web template files and the computer template files
         'Download any new or updated files
+        Form4.ProgressBar1.Maximum = ServerTemplateDates.Count
+        Form4.Show()
         For Each aFilename As String In ServerTemplateDates.Keys
+            Form4.ProgressBar1.Increment(1)
+            Application.DoEvents()
             If ClientTemplateDates.ContainsKey(aFilename) = False Then
                 DownloadTemplate(aFilename)
             Else
@@ -52,6 +56,7 @@ Public Class Form2
                 End If
             End If
         Next
+        Form4.Close()
 
 
         'load the templates files from the templates folder
