@@ -97,6 +97,7 @@ Partial Class Form1
         Me.chkReverbEnabled = New System.Windows.Forms.CheckBox()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.txtDescription = New Ebay_Helper_Mark_II.HtmlEditor()
+        Me.btnSaveTemplate = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -555,9 +556,17 @@ Partial Class Form1
         Me.txtDescription.Name = "txtDescription"
         Me.txtDescription.Size = New System.Drawing.Size(431, 120)
         '
+        'btnSaveTemplate
+        '
+        Me.btnSaveTemplate.Location = New System.Drawing.Point(450, 682)
+        Me.btnSaveTemplate.Name = "btnSaveTemplate"
+        Me.btnSaveTemplate.Size = New System.Drawing.Size(121, 23)
+        Me.btnSaveTemplate.Text = "Save Template"
+        '
         'Form1
         '
-        Me.ClientSize = New System.Drawing.Size(590, 675)
+        Me.ClientSize = New System.Drawing.Size(590, 717)
+        Me.Controls.Add(Me.btnSaveTemplate)
         Me.Controls.Add(Me.txtDescription)
         Me.Controls.Add(Me.Label35)
         Me.Controls.Add(Me.chkReverbEnabled)
@@ -715,4 +724,5 @@ Partial Class Form1
     Friend WithEvents chkReverbEnabled As CheckBox
     Friend WithEvents Label35 As Label
     Friend WithEvents txtDescription As HtmlEditor
+    Friend WithEvents btnSaveTemplate As Button
 End Class

@@ -10,7 +10,7 @@ Public Class Form2
     Public ItemTemplates As SortedList(Of String, Template)  'a dictionary of product templates that can be searched
     Private ServerTemplateDates As New SortedList 'A list of the names of the templates and the last date they were updated, as per the web server
     Friend ClientTemplateDates As New SortedList  'A list of the templates on this computer and the last date the local file was updated
-    Private TemplatesPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\Templates" 'The path to the template xml files.
+    Friend TemplatesPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\Templates" 'The path to the template xml files.
     Private TemplatesUrl As String = If(Environment.GetEnvironmentVariable("TEMPLATES_URL"), "http://templates.example/ItemTemplates/") 'The web server folder of the templates, set by TEMPLATES_URL.
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'displays an ordered list of product templates that can be selected and loaded to the screen

@@ -37,6 +37,8 @@ Public Class FormsTests
     End Sub
 
     Private Function OpenWindows() As Form2
+        App.Forms.Form2 = Nothing
+        App.Forms.Form1 = Nothing
         App.Forms.Form1.Show()
         Return App.Forms.Form2
     End Function
@@ -111,5 +113,25 @@ Public Class FormsTests
         Assert.True(aMain.chkeBayEnabled.Checked)
         Assert.Equal("<p>A <b>trumpet</b></p>", aMain.txtDescription.BodyHTML)
         Assert.Equal("Used", aMain.cmbeBayCondition.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveTemplate_ReplacesAndListsIt_AndKeepsItOverAnOlderServerCopy()
+        WriteTemplate(Server, "2026-01-01", New Template With {.TemplateName = "Sax", .Brand = "server"})
+        Dim aForm = OpenWindows()
+        Dim aMain = App.Forms.Form1
+        aMain.txtTemplateName.Text = "Sax"
+        aMain.txtBrand.Text = "Conn"
+        aMain.cmbeBayCondition.Text = "New"
+        aMain.chkMAP.Checked = True
+
+        aMain.btnSaveTemplate.PerformClick()
+
+        Assert.Equal({"Sax"}, Listed(aForm))
+        Dim aSaved = aForm.ItemTemplates("Sax")
+        Assert.Equal({"Conn", "New", True}, {aSaved.Brand, aSaved.EbayCondition, aSaved.MAP})
+        Assert.StartsWith("Sax,", Assert.Single(File.ReadAllLines(Path.Combine(Local, "TemplatesList.txt"))))
+        'a later start keeps the saved template rather than the server's older one
+        Assert.Equal("Conn", OpenWindows().ItemTemplates("Sax").Brand)
     End Sub
 End Class
