@@ -64,6 +64,7 @@ Public Class Form2
         Dim aFileStream As FileStream
         For Each adocumentName As String In IO.Directory.GetFiles(TemplatesPath)
             If IO.Path.GetExtension(adocumentName) = ".xtp" Then 'only get the xtp (item templates)
+                aFileStream = Nothing
                 Try
                     aFileStream = New FileStream(adocumentName, FileMode.Open)
                     Dim LoadedTemplate As Template = CType(aSerializer.Deserialize(aFileStream), Template)
@@ -72,8 +73,8 @@ Public Class Form2
                 Catch ex As Exception
                     MsgBox("Error in Template " & adocumentName)
                 End Try
-                aFileStream.Flush()
-                aFileStream.Close()
+                aFileStream?.Flush()
+                aFileStream?.Close()
             End If
         Next
         Dim FormPoint As New Point(Form1.Location.X + Form1.Width, Form1.Location.Y)
@@ -87,6 +88,7 @@ Public Class Form2
         Dim aFileStream As FileStream
         For Each adocumentName As String In IO.Directory.GetFiles(TemplatesPath)
             If IO.Path.GetExtension(adocumentName) = ".xtp" Then 'only get the xtp (item templates)
+                aFileStream = Nothing
                 Try
                     aFileStream = New FileStream(adocumentName, FileMode.Open)
                     Dim LoadedTemplate As Template = CType(aSerializer.Deserialize(aFileStream), Template)
@@ -95,8 +97,8 @@ Public Class Form2
                 Catch ex As Exception
                     MsgBox("Error in Template " & adocumentName)
                 End Try
-                aFileStream.Flush()
-                aFileStream.Close()
+                aFileStream?.Flush()
+                aFileStream?.Close()
             End If
         Next
     End Sub
@@ -107,16 +109,24 @@ Public Class Form2
         If Not aLocalPath.StartsWith(aBasePath, StringComparison.OrdinalIgnoreCase) Then
             Exit Sub
         End If
+        'gets it from the site, keeping the existing if that fails
+        Dim aWebClient As New WebClient
+        Dim aTemplateData As Byte()
+        Try
+            aTemplateData = aWebClient.DownloadData(TemplatesUrl & filename & ".xtp")
+        Catch ex As WebException
+            Exit Sub
+        End Try
         'deletes the existing if it exists
         If File.Exists(aLocalPath) Then
             File.Delete(aLocalPath)
         End If
-        'gets it from the site and puts it on the computer
-        Dim aWebClient As New WebClient
-        aWebClient.DownloadFile(TemplatesUrl & filename & ".xtp", aLocalPath)
+        'puts it on the computer
+        File.WriteAllBytes(aLocalPath, aTemplateData)
     End Sub
 
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         Dim aTemplate As Template = ItemTemplates.Item(ListBox1.SelectedItem.ToString)
         Form1.txtTemplateName.Text = aTemplate.TemplateName
         Form1.txtBodyMaterial.Text = aTemplate.BodyMaterial

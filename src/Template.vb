@@ -309,7 +309,11 @@ Public Class Template
             Return areverbenabled
         End Get
         Set(ByVal value As String)
-            areverbenabled = value
+            Try
+                areverbenabled = value
+            Catch ex As InvalidCastException
+                areverbenabled = False 'an empty or unknown value is not enabled
+            End Try
         End Set
     End Property
     Public Property ReverbMake() As String

@@ -47,27 +47,8 @@ Public Class FormsTests
         Return aForm.ListBox1.Items.Cast(Of String).ToArray()
     End Function
 
-    <Fact>
-    Public Sub Sync_DownloadsNewAndNewerTemplates_AndListsThemSorted()
-        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Trumpet", .Brand = "server"})
-        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Flute", .Brand = "server"})
-        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Clarinet", .Brand = "server"})
-        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Flute", .Brand = "local"})
-        WriteTemplate(Local, "2026-11-09", New Template With {.TemplateName = "Clarinet", .Brand = "local"})
-
-        Dim aForm = OpenWindows()
-
-        Assert.Equal({"Clarinet", "Flute", "Trumpet"}, Listed(aForm))
-        Assert.Equal("server", aForm.ItemTemplates("Trumpet").Brand)
-        Assert.Equal("server", aForm.ItemTemplates("Flute").Brand)
-        Assert.Equal("local", aForm.ItemTemplates("Clarinet").Brand)
-    End Sub
-
-    <Fact>
-    Public Sub List_ShowsAnErrorForAnUnreadableTemplate_AndLoadsTheRest()
-        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Flute"})
-        File.WriteAllText(Path.Combine(Local, "Broken.xtp"), "not a template")
-        'closes the message box, keeping what it said
+    'runs the action, closing each message box it shows and keeping what the box said
+    Private Function Messages(action As Action) As List(Of String)
         Dim aMessages As New List(Of String)
         Dim aTimer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler aTimer.Tick, Sub()
@@ -77,11 +58,54 @@ Public Class FormsTests
                                     Next
                                 End Sub
         aTimer.Start()
-        Dim aForm = OpenWindows()
+        action()
         aTimer.Stop()
+        Return aMessages
+    End Function
+
+    'a template file that another program holds open
+    Private Function Locked() As FileStream
+        Return New FileStream(Path.Combine(Local, "Locked.xtp"), FileMode.Create, FileAccess.ReadWrite, FileShare.None, 4096, FileOptions.DeleteOnClose)
+    End Function
+
+    <Fact>
+    Public Sub Sync_DownloadsNewAndNewerTemplates_AndListsThemSorted()
+        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Trumpet", .Brand = "server"})
+        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Flute", .Brand = "server"})
+        WriteTemplate(Server, "2026-11-05", New Template With {.TemplateName = "Clarinet", .Brand = "server"})
+        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Flute", .Brand = "local"})
+        WriteTemplate(Local, "2026-11-09", New Template With {.TemplateName = "Clarinet", .Brand = "local"})
+        'a newer Sax that fails to download keeps the local one
+        File.AppendAllText(Path.Combine(Server, "TemplatesList.txt"), "Sax,2026-11-05" & vbCrLf)
+        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Sax", .Brand = "local"})
+
+        Dim aForm = OpenWindows()
+
+        Assert.Equal({"Clarinet", "Flute", "Sax", "Trumpet"}, Listed(aForm))
+        Assert.Equal("local", aForm.ItemTemplates("Sax").Brand)
+        Assert.Equal("server", aForm.ItemTemplates("Trumpet").Brand)
+        Assert.Equal("server", aForm.ItemTemplates("Flute").Brand)
+        Assert.Equal("local", aForm.ItemTemplates("Clarinet").Brand)
+    End Sub
+
+    <Fact>
+    Public Sub List_ShowsAnErrorForAnUnreadableTemplate_AndLoadsTheRest()
+        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Flute"})
+        File.WriteAllText(Path.Combine(Local, "Broken.xtp"), "not a template")
+        'an empty Reverb flag reads as not enabled
+        WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Oboe"})
+        Dim anOboe = Path.Combine(Local, "Oboe.xtp")
+        File.WriteAllText(anOboe, File.ReadAllText(anOboe).Replace("<ReverbEnabled>False</ReverbEnabled>", "<ReverbEnabled />"))
+        Dim aForm As Form2 = Nothing
+        Dim aMessages As List(Of String)
+        Using aLock = Locked()
+            aMessages = Messages(Sub() aForm = OpenWindows())
+        End Using
 
         Assert.Contains(aMessages, Function(m) m.StartsWith("Error in Template ") AndAlso m.EndsWith("Broken.xtp"))
-        Assert.Equal({"Flute"}, Listed(aForm))
+        Assert.Contains(aMessages, Function(m) m.EndsWith("Locked.xtp"))
+        Assert.Equal({"Flute", "Oboe"}, Listed(aForm))
+        Assert.Equal(App.Forms.Form1.Right, aForm.Left)
     End Sub
 
     <Fact>
@@ -102,9 +126,11 @@ Public Class FormsTests
         WriteTemplate(Local, "2026-11-01", New Template With {.TemplateName = "Trumpet", .Brand = "Bach", .Category = "Brass",
                       .EbayEnabled = True, .Description = "<p>A <b>trumpet</b></p>", .EbayCondition = "Used"})
         Dim aForm = OpenWindows()
+        Dim aDoubleClick = Sub() GetType(Windows.Forms.Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(aForm.ListBox1, {EventArgs.Empty})
 
+        aDoubleClick() 'nothing selected yet
         aForm.ListBox1.SelectedItem = "Trumpet"
-        GetType(Windows.Forms.Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(aForm.ListBox1, {EventArgs.Empty})
+        aDoubleClick()
 
         Dim aMain = App.Forms.Form1
         Assert.Equal("Trumpet", aMain.txtTemplateName.Text)
@@ -125,7 +151,9 @@ Public Class FormsTests
         aMain.cmbeBayCondition.Text = "New"
         aMain.chkMAP.Checked = True
 
-        aMain.btnSaveTemplate.PerformClick()
+        Using aLock = Locked()
+            Messages(AddressOf aMain.btnSaveTemplate.PerformClick)
+        End Using
 
         Assert.Equal({"Sax"}, Listed(aForm))
         Dim aSaved = aForm.ItemTemplates("Sax")
