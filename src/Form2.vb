@@ -24,16 +24,19 @@ Public Class Form2
         Dim aTemplateFromNet As String()
         Dim aTemplateFromComputer As String()
         Dim aWebFileList As String() = aWebListing.Split({ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)  'splits the string downloaded from the internet into file information.
-        Try
-            For Each aFile As String In aWebFileList
+        For Each aFile As String In aWebFileList
+            Try
                 aTemplateFromNet = aFile.Split(",")
                 ServerTemplateDates.Add(aTemplateFromNet(0), aTemplateFromNet(1))
-            Next
-        Catch
-        End Try
+            Catch
+            End Try
+        Next
         While aTemplatesList.EndOfStream = False
             aTemplateFromComputer = aTemplatesList.ReadLine.Split(",")
-            ClientTemplateDates.Add(aTemplateFromComputer(0), aTemplateFromComputer(1))
+            Try
+                ClientTemplateDates.Add(aTemplateFromComputer(0), aTemplateFromComputer(1))
+            Catch
+            End Try
         End While
         aTemplatesList.Close()
         aTemplatesList = Nothing
